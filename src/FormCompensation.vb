@@ -1,0 +1,2 @@
+Partial Class FormCompensation
+End Class
