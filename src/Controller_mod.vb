@@ -6,6 +6,8 @@ Module Controller_mod
     Public dataArray(2048) As Byte
     Public dataArraySize As UInt32
     Public avrEepDataString, avrDataString As String
+    Public comErr, ftConnectStatus, dataError As Byte
+    Public AvrDeviceVerTxt, AvrBootVer, AvrSoftwareVer, AvrDataVer, flashDataString As String
 
     ''' <summary>
     ''' Turns the hex image of controller memory into the settings text. StringIn starts at
@@ -127,8 +129,8 @@ Module Controller_mod
         strIgnRpm1 = CStr(ConvertStrToSignedDec(StringIn.Substring(304, 2)) / 10)
         StringOut += "0f: " & strIgnRpm1 & " <advance>" & vbCrLf
         'Power Jet
-        strIgnRpm1 = CStr(ConvertStrToSignedDec(StringIn.Substring(306, 2)) * 100)
-        strIgnRpm2 = CStr(ConvertStrToSignedDec(StringIn.Substring(308, 2)) * 100)
+        strIgnRpm1 = CStr(ConvertStrToDec(StringIn.Substring(306, 2)) * 100)
+        strIgnRpm2 = CStr(ConvertStrToDec(StringIn.Substring(308, 2)) * 100)
         StringOut += "10: " & strIgnRpm1 & " " & strIgnRpm2 & " <power jet>" & vbCrLf
         'Comp Curve
         strIgnRpm1 = CStr(Convert16StrToSignedDec(StringIn.Substring(310, 4)) / 10)
@@ -556,6 +558,62 @@ Module Controller_mod
         avrDataString += "11: " & strIgnRpm1 & " " & strIgnRpm2 & " " & strIgnRpm3 & " " & strIgnRpm4 & " " & strIgnRpm5 & " " & strIgnRpm6 & " " & strIgnRpm7 & " " & _
         strIgnRpm8 & " " & strIgnRpm9 & " " & strIgnRpm10 & " " & strIgnRpm11 & " " & strIgnRpm12 & " " & strIgnRpm13 & " " & strIgnRpm14 & " " & strIgnRpm15 & " " & "<comp curve>" & vbCrLf
     End Sub
+
+    ''' <summary>
+    ''' Gives the index in text of value n (from 0) on the line that begins with tag, such as "05:".
+    ''' The values follow the tag, each after a single space, up to the label in angle brackets. A
+    ''' tag or a value that isn't there sets dataError = 1 and gives 0.
+    ''' </summary>
+    Public Function GetDataPosition(ByVal text As String, ByVal tag As String, ByVal n As UInt32) As UInt32
+        Dim lineStart, lineEnd, position As Integer
+        Dim i As UInt32
+        lineStart = (vbLf & text).IndexOf(vbLf & tag)
+        If lineStart >= 0 Then
+            lineEnd = (text & vbLf).IndexOfAny(New Char() {ControlChars.Cr, ControlChars.Lf}, lineStart)
+            position = lineStart + tag.Length + 1
+            For i = 1 To n
+                If position < lineEnd Then position = position + GetDataLength(text, position) + 1
+            Next
+            If position < lineEnd AndAlso text(position) <> "<" AndAlso GetDataLength(text, position) > 0 Then Return position
+        End If
+        dataError = 1
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' How many characters run from position to the next space or the line's end.
+    ''' </summary>
+    Public Function GetDataLength(ByVal text As String, ByVal position As UInt32) As UInt32
+        Return (text & " ").IndexOfAny(New Char() {" "c, ControlChars.Cr, ControlChars.Lf}, position) - position
+    End Function
+
+    ''' <summary>
+    ''' Two hex digits as read from the controller, "FF" giving 255.
+    ''' </summary>
+    Public Function ConvertStrToDec(ByVal hexText As String) As Integer
+        Return Convert.ToByte(hexText, 16)
+    End Function
+
+    ''' <summary>
+    ''' Two hex digits in two's complement, "FF" giving -1.
+    ''' </summary>
+    Public Function ConvertStrToSignedDec(ByVal hexText As String) As Integer
+        Return Convert.ToSByte(hexText, 16)
+    End Function
+
+    ''' <summary>
+    ''' Four hex digits, low byte first, as ConvertAvrStringToEepData packs them: "2C01" gives 300.
+    ''' </summary>
+    Public Function Convert16StrToDec(ByVal hexText As String) As Integer
+        Return Convert.ToUInt16(hexText.Substring(2, 2) & hexText.Substring(0, 2), 16)
+    End Function
+
+    ''' <summary>
+    ''' Four hex digits, low byte first, in two's complement: "F1FF" gives -15.
+    ''' </summary>
+    Public Function Convert16StrToSignedDec(ByVal hexText As String) As Integer
+        Return Convert.ToInt16(hexText.Substring(2, 2) & hexText.Substring(0, 2), 16)
+    End Function
 
     ''' <summary>
     ''' Maps a device code to its model name. Known codes fall in bands: 1–9, 101–103, 201–203 and
