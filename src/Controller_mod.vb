@@ -417,7 +417,26 @@ Module Controller_mod
             If (i = 13) Then Form1.CompAnglePoint14.Text = avrDataString.Substring(dataPosition, dataLength)
             If (i = 14) Then Form1.CompAnglePoint15.Text = avrDataString.Substring(dataPosition, dataLength)
         Next
+        TakeShownValues(Form1)
         If (dataError = 1) Then MsgBox("Data error!", , "Error!")
+    End Sub
+
+    ''' <summary>
+    ''' Mono's NumericUpDown loses a Text that is set after its Value was read back in the format it
+    ''' shows: the new text is shown, but Value keeps the old number. Setting each text once more
+    ''' makes Value take what is shown, as Windows Forms does at once.
+    ''' </summary>
+    Public Sub TakeShownValues(ByVal parent As Control)
+        Dim shown As String
+        For Each item As Control In parent.Controls
+            If TypeOf item Is NumericUpDown Then
+                shown = item.Text
+                item.Text = ""
+                item.Text = shown
+            Else
+                TakeShownValues(item)
+            End If
+        Next
     End Sub
 
     ''' <summary>

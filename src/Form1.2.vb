@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub SaveToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub SaveToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem1.Click
 
         Dim sw As StreamWriter
 
@@ -38,7 +38,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
 
         Dim sr As StreamReader
         Dim dataPosition As UInt32

@@ -24,6 +24,21 @@ Partial Public Class Form1
         IgnAnglePoint15Map2.Text = Convert.ToDouble(IgnAnglePoint15Map2.Value) - 0.1
         IgnAnglePoint16Map2.Text = Convert.ToDouble(IgnAnglePoint16Map2.Value) - 0.1
         '***************
+        TakeShownValues(GroupBox_IgnMap2)
+    End Sub
+    ''' <summary>
+    ''' Raises (+) or lowers (-) every point of map 1, and raises every point of map 2, by 0.1 degree
+    ''' per click, as ButtonMinusIgn2_Click lowers map 2.
+    ''' </summary>
+    Private Sub ButtonPlusMinusIgn_Click(sender As System.Object, e As System.EventArgs) Handles ButtonPlusIgn1.Click, ButtonMinusIgn1.Click, ButtonPlusIgn2.Click
+        Dim map As String = If(sender Is ButtonPlusIgn2, "Map2", "Map1")
+        Dim change As Double = If(sender Is ButtonMinusIgn1, -0.1, 0.1)
+        Dim point As NumericUpDown
+        For i = 1 To 16
+            point = Controls.Find("IgnAnglePoint" & i & map, True)(0)
+            point.Text = Convert.ToDouble(point.Value) + change
+        Next
+        TakeShownValues(point.Parent)
     End Sub
     ''' <summary>
     ''' FormCompensation is the project's default form instance, and Show opens it modelessly, so

@@ -26,6 +26,33 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Every second, and at once on Monitor, connects and shows the programmer, the controller and
+    ''' its software version.
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick, ConnectToolStripMenuItem.Click
+        AVR_Connect()
+        If ftdiDevice.IsOpen Then
+            TextBoxFTconnect.Text = "connected"
+            TextBoxFTconnect.BackColor = Color.LightGreen
+        Else
+            TextBoxFTconnect.Text = "not connected"
+            TextBoxFTconnect.BackColor = Color.Salmon
+        End If
+        If ftConnectStatus <> 0 Then
+            TextBoxAVRconnect.Text = AvrDeviceVerTxt
+            TextBoxAVRconnect.BackColor = Color.LightGreen
+        Else
+            TextBoxAVRconnect.Text = "not connected"
+            TextBoxAVRconnect.BackColor = Color.Salmon
+        End If
+        TextBoxSoftwareVer.Text = AvrSoftwareVer
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
+        FormAbout.Show()
+    End Sub
+
+    ''' <summary>
     ''' Sends one command and gives the controller's answer. No answer within the read time-out
     ''' sets comErr = 1.
     ''' </summary>
