@@ -33,7 +33,7 @@ Partial Public Class Form1
     Private Sub ButtonPlusMinusIgn_Click(sender As System.Object, e As System.EventArgs) Handles ButtonPlusIgn1.Click, ButtonMinusIgn1.Click, ButtonPlusIgn2.Click
         Dim map As String = If(sender Is ButtonPlusIgn2, "Map2", "Map1")
         Dim change As Double = If(sender Is ButtonMinusIgn1, -0.1, 0.1)
-        Dim point As NumericUpDown
+        Dim point As NumericUpDown = Nothing
         For i = 1 To 16
             point = Controls.Find("IgnAnglePoint" & i & map, True)(0)
             point.Text = Convert.ToDouble(point.Value) + change
