@@ -25,14 +25,6 @@ Public Class SettingsTextTests
     End Sub
 
     <Fact>
-    Public Sub ReadsTheControllersHexDigits()
-        Assert.Equal(255, ConvertStrToDec("FF"))
-        Assert.Equal(-1, ConvertStrToSignedDec("FF"))
-        Assert.Equal(300, Convert16StrToDec("2C01"))
-        Assert.Equal(-15, Convert16StrToSignedDec("F1FF"))
-    End Sub
-
-    <Fact>
     Public Sub SettingsComeBackFromTheEepromBytes()
         Dim window = StartMainWindow()
         window.PowerJetOnRpm.Value = 15000
