@@ -31,8 +31,11 @@ Partial Public Class Form1
             strFilename = SaveFileDialog1.FileName
             ' Append is False, so an existing file is replaced rather than extended.
             sw = New StreamWriter(strFilename, False)
-            sw.Write(avrDataString)
-            sw.Close()
+            Try
+                sw.Write(avrDataString)
+            Finally
+                sw.Close()
+            End Try
             sw = Nothing
         End If
 
@@ -60,8 +63,11 @@ Partial Public Class Form1
         If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             strFilename = OpenFileDialog1.FileName
             sr = New StreamReader(strFilename)
-            avrDataString = sr.ReadToEnd()
-            sr.Close()
+            Try
+                avrDataString = sr.ReadToEnd()
+            Finally
+                sr.Close()
+            End Try
             sr = Nothing
         End If
 
