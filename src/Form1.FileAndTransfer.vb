@@ -92,12 +92,9 @@ Partial Public Class Form1
 
     Private Sub ButtonProgram_Click(sender As Object, e As EventArgs) Handles ButtonProgram.Click
 
-        Dim dataVer As UInt32
         Dim dataVerString As String
         Dim da(2048) As Byte
         Dim i As UInt32
-        Dim c As UInt32
-        Dim len As UInt32
 
         If ftConnectStatus <> 0 Then
 
