@@ -67,10 +67,4 @@ Public Class FTDI
         Return FT_STATUS.FT_OK
     End Function
 
-    Public Function Close() As FT_STATUS
-        If Not opened Then Return FT_STATUS.FT_DEVICE_NOT_OPENED
-        opened = False
-        Return FT_STATUS.FT_OK
-    End Function
-
 End Class
